@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -1447,4 +1448,93 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton77 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton76 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton75 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton74 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton73 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton72 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton71 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton70 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton69 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton54 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton55 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton56 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton57 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton58 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton59 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton60 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton61 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton62 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton63 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton64 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton53 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton52 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton51 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton50 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton49 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton48 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton47 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton46 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton45 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton44 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton43 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton42 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton41 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton40 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton39 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton38 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton37 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton36 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton35 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton34 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton33 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton32 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton31 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton30 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton29 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton28 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton27 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton26 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton25 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton24 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton23 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton21 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton20 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
 End Class

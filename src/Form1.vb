@@ -518,7 +518,7 @@ Partial Public Class Form1
     ''' Starts every box at "0". The calculation converts their text to numbers, and an empty string
     ''' would fail that conversion with an exception.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBox1.Text = "0"
         TextBox2.Text = "0"
         TextBox3.Text = "0"
