@@ -63,7 +63,7 @@ Partial Public Class Form1
     Private Const silber_A = " + - 10% "
 
 
-    Private Sub RadioButton27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton27.CheckedChanged
         ' The Integer 0 is stored as the text "0". Along with the multiplier, this handler also
         ' resets the third digit box. Button1_Click reads TextBox3, so a result computed there
         ' afterwards uses 0 as its third digit.
@@ -76,7 +76,7 @@ Partial Public Class Form1
         TextBox4.Text = silber_M
 
     End Sub
-    Private Sub RadioButton40_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton40_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton40.CheckedChanged
         Label3.Text = silber_A
         Label4.Text = " Kein Wert "
 
@@ -99,12 +99,12 @@ Partial Public Class Form1
     Private Const gold_A = " + - 5% "
 
 
-    Private Sub RadioButton28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton28.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = gold_M
 
     End Sub
-    Private Sub RadioButton41_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton41_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton41.CheckedChanged
         Label3.Text = gold_A
         Label4.Text = " Kein Wert "
 
@@ -125,12 +125,12 @@ Partial Public Class Form1
     'Belegung für 2 Ringe!
     Private Const schwarz_T = " + - 250% "
 
-    Private Sub RadioButton29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton29.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = "1"
 
     End Sub
-    Private Sub RadioButton42_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton42_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton42.CheckedChanged
         Label3.Text = " Kein Wert "
         Label4.Text = schwarz_T
 
@@ -154,13 +154,13 @@ Partial Public Class Form1
     Private Const braun_T = " + - 100 "
 
 
-    Private Sub RadioButton30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton30.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = braun_M
 
     End Sub
 
-    Private Sub RadioButton43_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton43_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton43.CheckedChanged
         Label3.Text = braun_A
         Label4.Text = braun_T
 
@@ -182,20 +182,20 @@ Partial Public Class Form1
     Private Const rot_M = "100"
     Private Const rot_A = " + - 2% "
     Private Const rot_T = " + - 50 "
-    Private Sub RadioButton31_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton31_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton31.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = rot_M
 
 
     End Sub
-    Private Sub RadioButton44_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton44_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton44.CheckedChanged
         Label3.Text = rot_A
         Label4.Text = rot_T
 
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' Two-digit form of the calculation, and TextBox3 is not read. Digits "2" and "2" with
         ' multiplier "100" give 22 times 100, which is 2200, shown as 2.2 and " K Ohm". The
@@ -253,12 +253,12 @@ Partial Public Class Form1
     Private Const orange_M = "1000"
     Private Const orange_T = " + - 15 "
 
-    Private Sub RadioButton32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton32.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = orange_M
 
     End Sub
-    Private Sub RadioButton45_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton45_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton45.CheckedChanged
         Label3.Text = " Kein Wert "
         Label4.Text = orange_T
     End Sub
@@ -270,7 +270,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton20.CheckedChanged
         TextBox2.Text = "4"
 
     End Sub
@@ -280,12 +280,12 @@ Partial Public Class Form1
     Private Const gelb_T = " + - 25 "
 
 
-    Private Sub RadioButton33_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton33_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton33.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = gelb_M
 
     End Sub
-    Private Sub RadioButton46_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton46_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton46.CheckedChanged
         Label3.Text = " Kein Wert "
         Label4.Text = gelb_T
 
@@ -297,7 +297,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton21.CheckedChanged
         TextBox2.Text = "5"
 
     End Sub
@@ -308,12 +308,12 @@ Partial Public Class Form1
     Private Const gruen_T = " + - 20 "
 
 
-    Private Sub RadioButton34_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton34_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton34.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = gruen_M
 
     End Sub
-    Private Sub RadioButton47_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton47_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton47.CheckedChanged
         Label3.Text = gruen_A
         Label4.Text = gruen_T
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton22_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton22_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton22.CheckedChanged
         TextBox2.Text = "6"
 
     End Sub
@@ -334,12 +334,12 @@ Partial Public Class Form1
     Private Const blau_T = " + - 10 "
 
 
-    Private Sub RadioButton35_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton35_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton35.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = blau_M
 
     End Sub
-    Private Sub RadioButton48_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton48_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton48.CheckedChanged
         Label3.Text = blau_A
         Label4.Text = blau_T
 
@@ -352,7 +352,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton23_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton23_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton23.CheckedChanged
         TextBox2.Text = "7"
 
     End Sub
@@ -363,11 +363,11 @@ Partial Public Class Form1
     Private Const violett_T = " + - 5 "
 
 
-    Private Sub RadioButton36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton36.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = violett_M
     End Sub
-    Private Sub RadioButton49_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton49_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton49.CheckedChanged
         Label3.Text = violett_A
         Label4.Text = violett_T
 
@@ -380,7 +380,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton24.CheckedChanged
         TextBox2.Text = "8"
 
     End Sub
@@ -389,11 +389,11 @@ Partial Public Class Form1
     Private Const grau_M = "100000000"
     Private Const grau_T = " + - 1 "
 
-    Private Sub RadioButton37_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton37_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton37.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = grau_M
     End Sub
-    Private Sub RadioButton50_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton50_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton50.CheckedChanged
         Label3.Text = " Kein Wert "
         Label4.Text = grau_T
     End Sub
@@ -405,7 +405,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton25.CheckedChanged
         TextBox2.Text = "9"
 
     End Sub
@@ -414,12 +414,12 @@ Partial Public Class Form1
     Private Const weiss_M = "1000000000"
 
 
-    Private Sub RadioButton38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton38.CheckedChanged
         TextBox3.Text = 0
         TextBox4.Text = weiss_M
 
     End Sub
-    Private Sub RadioButton51_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton51_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton51.CheckedChanged
         Label3.Text = " Kein Wert "
         Label4.Text = " Kein Wert "
     End Sub
@@ -431,7 +431,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton26.CheckedChanged
         TextBox2.Text = "0"
 
     End Sub
@@ -439,14 +439,14 @@ Partial Public Class Form1
     'Belegung für 3 Ringe!
     Private Const keine_A = " + - 20% "
     Private Const keine_T = "Kein Wert "
-    Private Sub RadioButton39_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton39_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton39.CheckedChanged
         TextBox3.Text = 0
         ' A "0" multiplier makes every product zero, so the result shows "kein Wert" whatever the
         ' digits are.
         TextBox4.Text = "0"
 
     End Sub
-    Private Sub RadioButton52_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton52_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton52.CheckedChanged
         Label3.Text = keine_A
         Label4.Text = keine_T
 
