@@ -1,14 +1,25 @@
-' Opens Form1 as the program does and works its controls as a user does.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-Module FormDriver
-    Function OpenForm1() As Widerstandsrechner2_0.Form1
-        Dim form As New Widerstandsrechner2_0.Form1
+' Each test opens Form1 as the program does; afterwards every form left open is disposed.
+Public MustInherit Class Form1Tests
+    Implements IDisposable
+
+    Protected ReadOnly form As New Widerstandsrechner2_0.Form1
+
+    Protected Sub New()
         form.Show()
         Application.DoEvents()
-        Return form
-    End Function
+    End Sub
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each openForm In Application.OpenForms.Cast(Of Form)().ToList()
+            openForm.Dispose()
+        Next
+    End Sub
+End Class
+
+' Works Form1's controls as a user does, finding them by name.
+Module FormDriver
     Function Control(ByVal form As Form, ByVal name As String) As Object
         Return form.Controls.Find(name, True)(0)
     End Function

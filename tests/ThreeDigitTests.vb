@@ -1,11 +1,5 @@
 Public Class ThreeDigitTests
-    Implements IDisposable
-
-    Private ReadOnly form As Widerstandsrechner2_0.Form1 = OpenForm1()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits Form1Tests
 
     <Fact>
     Public Sub GelbViolettSchwarzRotBraunGives47KOhm()

@@ -1,14 +1,7 @@
 Public Class WindowTests
-    Implements IDisposable
+    Inherits Form1Tests
 
-    Private ReadOnly form As Widerstandsrechner2_0.Form1 = OpenForm1()
     Private questionAnswered As Boolean
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each openForm In Application.OpenForms.Cast(Of Form)().ToList()
-            openForm.Dispose()
-        Next
-    End Sub
 
     ' Answers the question box of Beenden with the button of that text, once it is open.
     Private Sub AnswerQuestionWith(ByVal answer As String)
