@@ -60,7 +60,7 @@ Partial Public Class Form1
     End Sub
 
     'Belegung für 2 Ringe!
-    Private Const silber_M = "0,01"
+    Private Const silber_M = 0.01
     Private Const silber_A = " + - 10% "
 
 
@@ -70,10 +70,9 @@ Partial Public Class Form1
         ' afterwards uses 0 as its third digit.
         TextBox3.Text = 0
         ' The multiplier constants are parsed as numbers in the calculation, not only displayed.
-        ' They use a comma as the decimal separator. The implicit string-to-number conversion
-        ' follows the current culture, so "0,01" and "0,1" read as fractions only where the comma
-        ' is the decimal mark. With digits 4 and 7, this multiplier gives 47 times 0.01, which is
-        ' 0.47 Ohm.
+        ' The fractions 0.01 and 0.1 are numbers, written to the box and read back in the same
+        ' culture, so they keep their value whatever the decimal mark. With digits 4 and 7, this
+        ' multiplier gives 47 times 0.01, which is 0.47 Ohm.
         TextBox4.Text = silber_M
 
     End Sub
@@ -96,7 +95,7 @@ Partial Public Class Form1
     End Sub
 
     'Belegung für 2 Ringe!
-    Private Const gold_M = "0,1"
+    Private Const gold_M = 0.1
     Private Const gold_A = " + - 5% "
 
 
@@ -124,7 +123,7 @@ Partial Public Class Form1
     End Sub
 
     'Belegung für 2 Ringe!
-    Private Const schwarz_T = " + - 250% "
+    Private Const schwarz_T = " + - 250 "
 
     Private Sub RadioButton29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton29.CheckedChanged
         TextBox3.Text = 0

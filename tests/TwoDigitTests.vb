@@ -20,4 +20,26 @@ Public Class TwoDigitTests
         Assert.Equal(value, Text(form, "Label5"))
         Assert.Equal(unit, Text(form, "Label6"))
     End Sub
+
+    <Fact>
+    Public Sub SchwarzRingShowsTemperatureCoefficientWithoutPercent()
+        ChooseTab(form, "TabPage1")
+        Click(form, "RadioButton42")
+        Assert.Equal(" Kein Wert ", Text(form, "Label3"))
+        Assert.Equal(" + - 250 ", Text(form, "Label4"))
+    End Sub
+
+    <Fact>
+    Public Sub SilberMultiplierIsAHundredthWhereThePointIsTheDecimalMark()
+        Dim german = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            ChooseTab(form, "TabPage1")
+            Click(form, "RadioButton7", "RadioButton23", "RadioButton27", "Button2")
+            Assert.Equal("0.47", Text(form, "Label5"))
+            Assert.Equal(" Ohm", Text(form, "Label6"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = german
+        End Try
+    End Sub
 End Class
